@@ -51,7 +51,9 @@ Public Class Form1
                     dblAnswer = gdblFirstNumber - dbl2ndNumber
                 Case "Multiplication"
                     dblAnswer = gdblFirstNumber * dbl2ndNumber
-                ' SQRT, TAN and POSNEG use only the shown number and ignore gdblFirstNumber.
+                Case "Division"
+                    dblAnswer = gdblFirstNumber / dbl2ndNumber
+                ' SQRT, SQUARE, TAN, SIN, COS, POSNEG and ABS use only the shown number and ignore gdblFirstNumber.
                 ' Pressing = afterwards runs the same one-number operation again on the new
                 ' result.
                 Case "SQRT"
@@ -63,6 +65,14 @@ Public Class Form1
                     dblAnswer = Math.Tan(dbl2ndNumber)
                 Case "POSNEG"
                     dblAnswer = dbl2ndNumber * -1
+                Case "SQUARE"
+                    dblAnswer = dbl2ndNumber * dbl2ndNumber
+                Case "SIN"
+                    dblAnswer = Math.Sin(dbl2ndNumber)
+                Case "COS"
+                    dblAnswer = Math.Cos(dbl2ndNumber)
+                Case "ABS"
+                    dblAnswer = Math.Abs(dbl2ndNumber)
             End Select
             ' The answer stays in the display, so a following operator uses it as the next first
             ' number. For example, 2 + 3 = shows 5, then * 4 = gives 20.
@@ -277,6 +287,52 @@ Public Class Form1
             gstrMathToPerform = "Subtract"
             gdblFirstNumber = Convert.ToDouble(txtDisplay.Text)
             gboolAppendDisplay = False
+        Catch ex As Exception
+            MsgBox("There is an error")
+        End Try
+    End Sub
+
+    Private Sub btnDivide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDivide.Click
+        Try
+            gstrMathToPerform = "Division"
+            gdblFirstNumber = Convert.ToDouble(txtDisplay.Text)
+            gboolAppendDisplay = False
+        Catch ex As Exception
+            MsgBox("There is an error")
+        End Try
+    End Sub
+
+    Private Sub btnSquare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSquare.Click
+        Try
+            gstrMathToPerform = "SQUARE"
+            subDoTheMath()
+        Catch ex As Exception
+            MsgBox("There is an error")
+        End Try
+    End Sub
+
+    Private Sub btnSIN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSIN.Click
+        Try
+            gstrMathToPerform = "SIN"
+            subDoTheMath()
+        Catch ex As Exception
+            MsgBox("There is an error")
+        End Try
+    End Sub
+
+    Private Sub btnCOS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCOS.Click
+        Try
+            gstrMathToPerform = "COS"
+            subDoTheMath()
+        Catch ex As Exception
+            MsgBox("There is an error")
+        End Try
+    End Sub
+
+    Private Sub btnAbsolute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbsolute.Click
+        Try
+            gstrMathToPerform = "ABS"
+            subDoTheMath()
         Catch ex As Exception
             MsgBox("There is an error")
         End Try

@@ -29,8 +29,11 @@ Public Class Form1Tests
     <InlineData("btnInput5 btnClear", "0")>
     <InlineData("btnInput2 btnAdd btnInput3 btnEqual btnMultiply btnInput4 btnEqual", "20")>
     <InlineData("btnInput1 btnInput2 btnSubtract btnInput5 btnEqual", "7")>
+    <InlineData("btnInput7 btnDivide btnInput2 btnEqual", "3.5")>
     <InlineData("btnInput9 btnSQRT", "3")>
+    <InlineData("btnInput1 btnInput2 btnSquare", "144")>
     <InlineData("btnInput5 btnPosNeg", "-5")>
+    <InlineData("btnInput3 btnPosNeg btnAbsolute", "3")>
     Public Sub ButtonsShowTheResult(ByVal buttons As String, ByVal expected As String)
         Using form As Form1 = Shown()
             Assert.Equal(expected, Press(form, buttons))
@@ -39,6 +42,8 @@ Public Class Form1Tests
 
     <Theory>
     <InlineData("btnTAN")>
+    <InlineData("btnSIN")>
+    <InlineData("btnCOS")>
     Public Sub TrigonometryTakesRadians(ByVal button As String)
         Dim expected As Double = If(button = "btnTAN", Math.Tan(45), If(button = "btnSIN", Math.Sin(45), Math.Cos(45)))
         Using form As Form1 = Shown()
