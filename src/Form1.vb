@@ -3,13 +3,13 @@ Public Class Form1
     Dim gdblFirstNumber As Double
     ''' <summary>
     ''' Holds the operation key read by subDoTheMath. Each button's string must match its Case label
-    ''' there exactly; subtraction uses "Subtract", and an unmatched key leaves the answer at 0.
+    ''' there exactly; subtraction uses "Subtract", and with no key yet = shows the number as it is.
     ''' </summary>
     Dim gstrMathToPerform As String 'Multiplication||Subtraction||Addition||Division
 
     ''' <summary>
     ''' When False, the next digit or decimal replaces the display instead of adding to it. The
-    ''' operator buttons set it False, so after 12 and + the next 3 shows "3", not "123".
+    ''' operator buttons and each result set it False, so after 12 and + the next 3 shows "3", not "123".
     ''' </summary>
     Dim gboolAppendDisplay As Boolean
 
@@ -73,10 +73,13 @@ Public Class Form1
                     dblAnswer = Math.Cos(dbl2ndNumber)
                 Case "ABS"
                     dblAnswer = Math.Abs(dbl2ndNumber)
+                Case Else
+                    dblAnswer = dbl2ndNumber
             End Select
             ' The answer stays in the display, so a following operator uses it as the next first
-            ' number. For example, 2 + 3 = shows 5, then * 4 = gives 20.
+            ' number. For example, 2 + 3 = shows 5, then * 4 = gives 20. A digit starts a new number.
             txtDisplay.Text = dblAnswer.ToString
+            gboolAppendDisplay = False
         Catch ex As Exception
             MsgBox("There is an error")
         End Try
@@ -232,8 +235,8 @@ Public Class Form1
 
     Private Sub btnDecimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecimal.Click
         Try
-            'Does not allow more than 1 decimal since there can only be 1 decimal
-            If txtDisplay.Text.Contains(".") Then
+            'Does not allow more than 1 decimal in the number being typed since there can only be 1 decimal
+            If gboolAppendDisplay AndAlso txtDisplay.Text.Contains(".") Then
                 Beep()
             Else
                 'if there is not a decimal then add it

@@ -28,6 +28,8 @@ Public Class Form1Tests
     <InlineData("btnInput1 btnDecimal btnInput5 btnDecimal btnInput2", "1.52")>
     <InlineData("btnInput5 btnClear", "0")>
     <InlineData("btnInput2 btnAdd btnInput3 btnEqual btnMultiply btnInput4 btnEqual", "20")>
+    <InlineData("btnInput2 btnAdd btnInput3 btnEqual btnInput4", "4")>
+    <InlineData("btnInput5 btnEqual", "5")>
     <InlineData("btnInput1 btnInput2 btnSubtract btnInput5 btnEqual", "7")>
     <InlineData("btnInput7 btnDivide btnInput2 btnEqual", "3.5")>
     <InlineData("btnInput9 btnSQRT", "3")>
